@@ -68,8 +68,8 @@ Public Class SPMLogViewer
         _output = ""
         System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
-        _log_data.Replace(vbCrLf, Chr(10))
-        _log_data.Replace(Chr(13), Chr(10))
+        _log_data = _log_data.Replace(vbCrLf, Chr(10))
+        _log_data = _log_data.Replace(Chr(13), Chr(10))
         _log_lines = Split(_log_data, Chr(10))
         _counter = 0
         Me.barFilterProgress.ForeColor = Color.Blue
