@@ -7,7 +7,6 @@ Public Class Tail
     Private ReadOnly _filename As String
     Private ReadOnly _buffersize As Integer
     Private _running As Boolean
-    Private _thread As Threading.Thread
 
     Public Event DataReceived(ByVal sender As Object, ByVal data As String)
 
@@ -18,9 +17,8 @@ Public Class Tail
 
     Public Sub Start()
         _running = True
-        _thread = New Threading.Thread(AddressOf _follow)
         ' A window closed by its title bar doesn't wait for this thread.
-        _thread.IsBackground = True
+        Dim _thread As New Threading.Thread(AddressOf _follow) With {.IsBackground = True}
         _thread.Start()
     End Sub
 
