@@ -6,7 +6,7 @@ Public Class SPMAbout
     End Sub
 
     Private Sub SPMAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.txtAbout.Text = "BRIVOLIA SIP Proxy Manager" & Chr(13) & Chr(10) & ChrW(169) & " BRIVOLIA Ltd. 2012 " & Chr(13) & Chr(10) & "Version 11.0"
+        Me.txtAbout.Text = "BRIVOLIA SIP Proxy Manager" & vbCrLf & ChrW(169) & " BRIVOLIA Ltd. 2012 " & vbCrLf & "Version 11.0"
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

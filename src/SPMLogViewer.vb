@@ -68,9 +68,9 @@ Public Class SPMLogViewer
         _output = ""
         System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
-        _log_data = _log_data.Replace(vbCrLf, Chr(10))
-        _log_data = _log_data.Replace(Chr(13), Chr(10))
-        _log_lines = Split(_log_data, Chr(10))
+        _log_data = _log_data.Replace(vbCrLf, vbLf)
+        _log_data = _log_data.Replace(vbCr, vbLf)
+        _log_lines = Split(_log_data, vbLf)
         _counter = 0
         Me.barFilterProgress.ForeColor = Color.Blue
         Me.barFilterProgress.Value = 0
