@@ -92,18 +92,15 @@ Public Class SPMLogViewer
         ' Resets every character's back color to the box's background before the matches are
         ' painted yellow.
         Me.txtFilteredViewer.SelectAll()
-
-        Dim _deselectioncolor As Color = Me.txtFilteredViewer.BackColor
-        Me.txtFilteredViewer.SelectionBackColor = _deselectioncolor
-        _position = 0
+        Me.txtFilteredViewer.SelectionBackColor = Me.txtFilteredViewer.BackColor
         ' Without MatchCase, Find ignores case; it returns -1 once no match is left.
-        _position = Me.txtFilteredViewer.Find(_pattern, _position, Me.txtFilteredViewer.TextLength, RichTextBoxFinds.None)
+        _position = Me.txtFilteredViewer.Find(_pattern, 0, Me.txtFilteredViewer.TextLength, RichTextBoxFinds.None)
         While _position >= 0
 
 
             ' Find leaves the match selected, so this colors only that match.
             Me.txtFilteredViewer.SelectionBackColor = Color.Yellow
-            Me.barFilterProgress.Value = CInt(CDbl(_position) / CDbl(Me.txtFilteredViewer.Text.Length) * 100)
+            Me.barFilterProgress.Value = CInt(_position / Me.txtFilteredViewer.Text.Length * 100)
             ' Resuming after the end of the match keeps the same match from being found again, so
             ' overlapping matches are not highlighted.
             _position = Me.txtFilteredViewer.Find(_pattern, _position + _pattern.Length, Me.txtFilteredViewer.TextLength, RichTextBoxFinds.None)
@@ -117,7 +114,7 @@ Public Class SPMLogViewer
 
     Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
 
-        _populateFilteredViewer(CType(Me.txtLogFilter.Text, String))
+        _populateFilteredViewer(Me.txtLogFilter.Text)
 
     End Sub
 
