@@ -135,7 +135,7 @@ Public Class SPMLogViewer
     Private Sub tabLogViewer_Selected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles tabLogViewer.Selected
         ' Filter stays disabled on the live tab, so Enter (the AcceptButton) only filters from the
         ' search tab with text entered.
-        If Me.tabLogViewer.SelectedTab.Name = "pageFilteredLogViewer" AndAlso Me.txtLogFilter.Text IsNot Nothing And Me.txtLogFilter.Text <> "" Then
+        If Me.tabLogViewer.SelectedTab.Name = "pageFilteredLogViewer" AndAlso Me.txtLogFilter.Text IsNot Nothing AndAlso Me.txtLogFilter.Text <> "" Then
             Me.btnFilter.Enabled = True
         Else
             Me.btnFilter.Enabled = False
