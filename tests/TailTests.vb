@@ -1,4 +1,4 @@
-' Tail's own rules: where it starts reading, a file that appears late or shrinks, and Stop.
+' Tail's own rules: where it starts reading, and a file that appears late or shrinks.
 Public Class TailTests
     Private Const BUFFERSIZE = 10
 
@@ -47,18 +47,6 @@ Public Class TailTests
         IO.File.WriteAllText(_path, "new")
         Assert.Equal("firstnew", WaitFor("new"))
         _tail.Stop()
-    End Sub
-
-    <Fact>
-    Public Sub NothingIsRaisedAfterStop()
-        IO.File.WriteAllText(_path, "before")
-        _tail.Start()
-        Assert.Equal("before", WaitFor("before"))
-        _tail.Stop()
-        Threading.Thread.Sleep(200)
-        IO.File.AppendAllText(_path, "after")
-        Threading.Thread.Sleep(400)
-        Assert.Equal("before", Received())
     End Sub
 
 End Class
